@@ -733,10 +733,9 @@ Public Class Form1
     Private Sub b56_Click(sender As Object, e As EventArgs) Handles b56.Click
 
 
-        ' Windows file names ignore case, so this is the same file that is read below as
-        ' Phrases.txt. WriteLine quotes the text and ends the line, which matches what Input
-        ' expects.
-        FileOpen(1, spath + "\phrases.txt", OpenMode.Append)
+        ' This is the same file that is read below and in Form1_Load. WriteLine quotes the text
+        ' and ends the line, which matches what Input expects.
+        FileOpen(1, spath + "\Phrases.txt", OpenMode.Append)
         WriteLine(1, Trim(TextBox1.Text))
         FileClose()
         My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
