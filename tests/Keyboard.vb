@@ -14,7 +14,9 @@ Module Keyboard
         Global.EYEWRITE.My.MyProject.Forms.Form1 = Nothing
         If saved IsNot Nothing Then File.WriteAllText(DataFile("Textbox_Content.txt"), saved)
         File.WriteAllLines(DataFile("Phrases.txt"), phrases.Select(Function(p) """" & p & """"))
+        ' A new process starts these globals afresh; Form1_Load does not.
         GlobalVariables.i = 0
+        GlobalVariables.textboxContent = Nothing
         GlobalVariables.timeron = 0
         Dim form = Global.EYEWRITE.My.MyProject.Forms.Form1
         form.Show()
