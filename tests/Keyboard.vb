@@ -1,8 +1,9 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts EYEWRITE's Form1 as the program does, through its default instance, after writing the
 ''' files that Form1_Load reads, and raises on its controls what a pointer or the timer raises.
 ''' </summary>
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Module Keyboard
 
     Function DataFile(name As String) As String
