@@ -976,7 +976,7 @@ Public Class Form1
             ' i is shared with the phrase loaders, so saving a phrase restarts the rotation at the
             ' first phrase.
             i = i + 1
-            If i = totalphrases Then
+            If i >= totalphrases Then
                 i = 0
             End If
         End If

@@ -19,6 +19,7 @@ Module Keyboard
         GlobalVariables.i = 0
         GlobalVariables.textboxContent = Nothing
         GlobalVariables.timeron = 0
+        GlobalVariables.phrase = New Object(1000) {}
         Dim form = Global.EYEWRITE.My.MyProject.Forms.Form1
         form.Show()
         Application.DoEvents()

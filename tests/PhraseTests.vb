@@ -36,6 +36,16 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Sub The_scan_keeps_going_with_no_stored_phrases()
+        Dim form = Start("")
+        Raise(form.btext1, "OnMouseEnter", EventArgs.Empty)
+        For n = 1 To 1002
+            Tick(form)
+        Next
+        Assert.Equal("", form.btext1.Text)
+    End Sub
+
+    <Fact>
     Sub A_click_on_btext1_appends_its_phrase_trimmed_and_a_space()
         Dim form = Start("""Γεια"",", "  καλή μέρα ")
         Tick(form)
