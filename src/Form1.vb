@@ -300,9 +300,9 @@ Public Class Form1
         Loop
 
         ' Assigning TextBox1.Text here raises TextChanged, which saves the text again before this
-        ' method goes on. The extra space makes the next key start a new word, and it is also
-        ' saved.
-        If textboxContent = "" Then
+        ' method goes on. Text that does not end in a space gets one, so the next key starts a new
+        ' word; it is also saved.
+        If textboxContent = "" Or Microsoft.VisualBasic.Right(textboxContent, 1) = " " Then
             TextBox1.Text = textboxContent
         Else
             TextBox1.Text = textboxContent + " "
