@@ -719,7 +719,7 @@ Public Class Form1
             TextBox1.Text = Microsoft.VisualBasic.Left(TextBox1.Text, TextBox1.TextLength - 1)
         End If
 
-        CurrentWordLength = CurrentWordLength - 1
+        If CurrentWordLength > 0 Then CurrentWordLength = CurrentWordLength - 1
         lblcurrentwordlength.Text = CurrentWordLength
         ' The key press takes focus away from TextBox1. Focus comes back before the Right key is
         ' sent, since SendKeys goes to the focused control.
