@@ -331,7 +331,7 @@ Public Class Form1
         ' SendKeys sends the key to whichever control has focus, so the Focus call must come
         ' first.
         TextBox1.Focus()
-        SendKeys.Send("{RIGHT}")
+        SendKeys.Send("^{END}")
     End Sub
 
     Private Sub b43_Click(sender As Object, e As EventArgs)
@@ -721,13 +721,13 @@ Public Class Form1
 
         If CurrentWordLength > 0 Then CurrentWordLength = CurrentWordLength - 1
         lblcurrentwordlength.Text = CurrentWordLength
-        ' The key press takes focus away from TextBox1. Focus comes back before the Right key is
+        ' The key press takes focus away from TextBox1. Focus comes back before Ctrl+End is
         ' sent, since SendKeys goes to the focused control.
         TextBox1.Focus()
         ' Background playback returns at once, so the click sound does not hold up typing.
         My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
         TextBox1.Focus()
-        SendKeys.Send("{RIGHT}")
+        SendKeys.Send("^{END}")
     End Sub
 
     Private Sub b56_Click(sender As Object, e As EventArgs) Handles b56.Click
@@ -796,7 +796,7 @@ Public Class Form1
         CurrentWordLength = 0
         My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
         TextBox1.Focus()
-        SendKeys.Send("{RIGHT}")
+        SendKeys.Send("^{END}")
     End Sub
 
     Private Sub b50_MouseLeave(sender As Object, e As EventArgs) Handles b50.MouseLeave
@@ -831,7 +831,7 @@ Public Class Form1
         CurrentWordLength = 0
         My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
         TextBox1.Focus()
-        SendKeys.Send("{RIGHT}")
+        SendKeys.Send("^{END}")
 
     End Sub
 

@@ -52,10 +52,10 @@ Module GlobalVariables
                 Form1.TextBox1.Text = Form1.TextBox1.Text & vletter & " "
                 CurrentWordLength = 0
                 My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
-                ' Focus comes first because SendKeys delivers the Right key press to whichever
+                ' Focus comes first because SendKeys delivers the Ctrl+End key press to whichever
                 ' control has focus.
                 Form1.TextBox1.Focus()
-                SendKeys.Send("{RIGHT}")
+                SendKeys.Send("^{END}")
 
             Else
                 Form1.TextBox1.Text = Form1.TextBox1.Text & vletter & " "
@@ -63,7 +63,7 @@ Module GlobalVariables
                 My.Computer.Audio.Play(My.Resources.click, AudioPlayMode.Background)
 
                 Form1.TextBox1.Focus()
-                SendKeys.Send("{RIGHT}")
+                SendKeys.Send("^{END}")
             End If
         ElseIf Form1.TextBox1.TextLength = 0 Then
             Form1.TextBox1.Text = Form1.TextBox1.Text & UCase(vletter)
@@ -81,7 +81,7 @@ Module GlobalVariables
             Form1.lblcurrentwordlength.Text = CurrentWordLength
 
             Form1.TextBox1.Focus()
-            SendKeys.Send("{RIGHT}")
+            SendKeys.Send("^{END}")
         End If
 
     End Sub
