@@ -93,16 +93,16 @@ Module GlobalVariables
     ''' </summary>
     Public Sub AlignButtons()
         Dim ybuttonsquaresize, xbuttonsquaresize As Double
-        ' With an 800 x 700 form, each cell is 100 x 100. btext1 is then 200 wide and TextBox1 is
-        ' 600 wide. Assigning a Double to an integer size rounds it, so 1000 / 7 = 142.857 becomes
-        ' 143.
-        ybuttonsquaresize = (Form1.Height) / 7
-        xbuttonsquaresize = Form1.Width / 8
+        ' With an 800 x 700 client area, each cell is 100 x 100. btext1 is then 200 wide and
+        ' TextBox1 is 600 wide. Assigning a Double to an integer size rounds it, so 1000 / 7 =
+        ' 142.857 becomes 143.
+        ybuttonsquaresize = (Form1.ClientSize.Height) / 7
+        xbuttonsquaresize = Form1.ClientSize.Width / 8
 
         Form1.btext1.Width = xbuttonsquaresize * 2
         Form1.btext1.Height = ybuttonsquaresize
         Form1.btext1.Location = New Point(0, 0)
-        Form1.TextBox1.Width = Form1.Width - Form1.btext1.Width
+        Form1.TextBox1.Width = Form1.ClientSize.Width - Form1.btext1.Width
 
         Form1.TextBox1.Height = ybuttonsquaresize
         Form1.TextBox1.Location = New Point(Form1.btext1.Width, 0)
