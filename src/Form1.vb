@@ -286,9 +286,7 @@ Public Class Form1
         toolTip1.SetToolTip(Me.btext1, "Σάρωση Φράσεων")
 
         ' The form cursor is built from the handle of the cur4 resource.
-        Dim appCursor = My.Resources.cur4
-        Dim handle = appCursor.Handle
-        Cursor = New Cursor(handle)
+        Cursor = New Cursor(My.Resources.cur4.Handle)
 
 
         'SEE IF TEXTBOX.TXT contains files
