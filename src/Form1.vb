@@ -315,16 +315,16 @@ Public Class Form1
 
         Do While Not EOF(2)
 
-            Input(2, phrase(i))
-            i = i + 1
+            Input(2, phrase(phraseIndex))
+            phraseIndex = phraseIndex + 1
         Loop
         ' totalphrases is the count that Timer1_Tick wraps at.
-        totalphrases = i
+        totalphrases = phraseIndex
 
         FileClose()
-        ' i is the same index that Timer1_Tick uses for display, so it starts from the first
-        ' phrase.
-        i = 0
+        ' phraseIndex is the same index that Timer1_Tick uses for display, so it starts from the
+        ' first phrase.
+        phraseIndex = 0
 
         ' SendKeys sends the key to whichever control has focus, so the Focus call must come
         ' first.
@@ -740,19 +740,19 @@ Public Class Form1
 
         ' The whole list is read again from index 0 so that the new phrase joins the rotation and
         ' totalphrases matches the array.
-        i = 0
+        phraseIndex = 0
 
 
         FileOpen(2, spath + "\Phrases.txt", OpenMode.Input)
         Do While Not EOF(2)
 
-            Input(2, phrase(i))
-            i = i + 1
+            Input(2, phrase(phraseIndex))
+            phraseIndex = phraseIndex + 1
         Loop
-        totalphrases = i
+        totalphrases = phraseIndex
         FileClose()
-        ' i is also the timer's display index, so it is set back to the first phrase.
-        i = 0
+        ' phraseIndex is also the timer's display index, so it is set back to the first phrase.
+        phraseIndex = 0
 
     End Sub
 
@@ -968,14 +968,14 @@ Public Class Form1
 
         'DISPLAY PHRASES IN TIMELY INTERVALS
         If Me.Timer1.Interval = 2000 Then
-            btext1.Text = phrase(i)
+            btext1.Text = phrase(phraseIndex)
             My.Computer.Audio.Play(My.Resources.phrasetimer, AudioPlayMode.Background)
 
-            ' i is shared with the phrase loaders, so saving a phrase restarts the rotation at the
-            ' first phrase.
-            i = i + 1
-            If i >= totalphrases Then
-                i = 0
+            ' phraseIndex is shared with the phrase loaders, so saving a phrase restarts the rotation
+            ' at the first phrase.
+            phraseIndex = phraseIndex + 1
+            If phraseIndex >= totalphrases Then
+                phraseIndex = 0
             End If
         End If
 

@@ -28,7 +28,7 @@ Module GlobalVariables
     ''' Holds 1001 entries, indices 0 to 1000.
     ''' </summary>
     Public phrase(1000)
-    Public i = 0
+    Public phraseIndex = 0
     ''' <summary>
     ''' Appends one pressed key to TextBox1 and handles capitalisation, final sigma and the
     ''' word-length counter. Punctuation always adds a trailing space, which the capital-letter test

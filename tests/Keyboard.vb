@@ -16,7 +16,7 @@ Module Keyboard
         If saved IsNot Nothing Then File.WriteAllText(DataFile("Textbox_Content.txt"), saved)
         File.WriteAllLines(DataFile("Phrases.txt"), phrases.Select(Function(p) """" & p & """"))
         ' A new process starts these globals afresh; Form1_Load does not.
-        GlobalVariables.i = 0
+        GlobalVariables.phraseIndex = 0
         GlobalVariables.textboxContent = Nothing
         GlobalVariables.timeron = 0
         GlobalVariables.phrase = New Object(1000) {}
